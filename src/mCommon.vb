@@ -2,7 +2,11 @@ Option Explicit On
 
 Module mCommon
     Public Sub Main()
-
+        ' The first form closes itself once it has exported, or once it has opened the setup screen,
+        ' which then runs until the user closes it.
+        Application.Run(frmCynovikToAttache)
+        If Not GetBoolArg("Export") Then Application.Run(frmAmendDiscounts)
+        My.Settings.Save()
     End Sub
 
     Public Function GetBoolArg(ByRef strArgName As String) As Boolean
