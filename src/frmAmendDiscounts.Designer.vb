@@ -99,6 +99,7 @@ Partial Class frmAmendDiscounts
         'DiscountMatrixDataGridView
         '
         Me.DiscountMatrixDataGridView.AutoGenerateColumns = False
+        Me.DiscountMatrixDataGridView.AllowUserToAddRows = False
         Me.DiscountMatrixDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DiscountMatrixDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
         Me.DiscountMatrixDataGridView.DataSource = Me.DiscountMatrixBindingSource

@@ -11,9 +11,6 @@ Public Class frmAmendDiscounts
     Private Sub frmAmendDiscounts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         'Populate Dataset from Discount matrix file
-        ' The grid is bound again once the rows are in: Mono's grid, bound while the first row comes
-        ' in, starts a new row in its place and shows one row too few.
-        DiscountMatrixDataGridView.DataSource = Nothing
         If File.Exists(DataFilename) Then
             Try
                 ' IgnoreSchema loads rows into the typed dataset's own tables.
@@ -23,7 +20,6 @@ Public Class frmAmendDiscounts
                 My.Application.Log.WriteEntry("Unable to read XML file " & DataFilename & vbNewLine & If(ex.InnerException IsNot Nothing, ex.InnerException.ToString, ex.ToString))
             End Try
         End If
-        DiscountMatrixDataGridView.DataSource = DiscountMatrixBindingSource
 
     End Sub
 
