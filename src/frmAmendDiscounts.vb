@@ -23,6 +23,15 @@ Public Class frmAmendDiscounts
 
     End Sub
 
+    Private Sub DiscountMatrixBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscountMatrixBindingNavigatorSaveItem.Click
+        DiscountMatrixDataGridView.EndEdit()
+        DiscountMatrixBindingSource.EndEdit()
+        ' Written with its schema, since InitData reads the schema first. The export and the report
+        ' read the matrix under DiscMatrixFile, so that is pointed at the file written.
+        CynovikDiscMatrix.WriteXml(DataFilename, XmlWriteMode.WriteSchema)
+        My.Settings.DiscMatrixFile = DataFilename
+    End Sub
+
     Private Sub btnChooseSPIncoming_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChooseSPIncoming.Click
         With OpenFileDialog1
             If File.Exists(txtSPFile.Text) Then

@@ -44,4 +44,38 @@ Public Class SetupTests
             Assert.Equal({"1|15", "2|25"}, GridRows(grid))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SaveData_KeepsTheGridRowsForTheReportAndTheExport()
+        PointSettingsAt({"A1|G|Item|1|1|20.00|1", "A2|G|Item|1|1|10.00|2"}, {})
+        Settings.ConfigPath = NewFolder()
+        Using setup As New frmAmendDiscounts
+            setup.Show()
+            For Each codeAndPerc In {({1, 15}), ({2, 25}), ({3, 5})}
+                setup.BindingNavigatorAddNewItem.PerformClick()
+                setup.BindingNavigatorMoveLastItem.PerformClick()
+                Dim added = CType(setup.DiscountMatrixBindingSource.Current, DataRowView)
+                added("DiscountMatrixCode") = codeAndPerc(0)
+                added("DiscountPerc") = codeAndPerc(1)
+            Next
+            setup.BindingNavigatorDeleteItem.PerformClick()
+            setup.DiscountMatrixBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Using report As New frmReports
+            report.Show()
+            Assert.Equal({"1|15", "2|25"}, GridRows(report.ReportViewer1.Controls.OfType(Of DataGridView)().Single()))
+        End Using
+        Dim breaks = Export().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(line) line.Substring(line.IndexOf("<UP>")))
+        Assert.Equal({"<UP>100000000.00,9,17,,,", "<UP>100000000.00,9,7.5,,,"}, breaks)
+    End Sub
+
+    <Fact>
+    Public Sub UnreadableMatrixFile_GridOpensEmpty()
+        PointSettingsAt({}, {}, 1, 15)
+        File.WriteAllText(Settings.DiscMatrixFile, "not a matrix")
+        Using setup As New frmAmendDiscounts
+            setup.Show()
+            Assert.Empty(GridRows(setup.DiscountMatrixDataGridView))
+        End Using
+    End Sub
 End Class
