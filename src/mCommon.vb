@@ -7,6 +7,7 @@ Module mCommon
         Application.Run(frmCynovikToAttache)
         If Not GetBoolArg("Export") Then Application.Run(frmAmendDiscounts)
         My.Settings.Save()
+        My.Application.Log.DefaultFileLogWriter.Flush()
     End Sub
 
     Public Function GetBoolArg(ByRef strArgName As String) As Boolean
