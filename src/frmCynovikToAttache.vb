@@ -59,6 +59,9 @@ Public Class frmCynovikToAttache
         ' each special price looks up its list price through dvStock.
         LoadStock()
         dvStock = DsBelnovexStock.StkMasterPrice.DefaultView
+        ' ExportCustSP reads the special prices through CustspprcBindingSource, so they are loaded
+        ' into the table that it is bound to.
+        dtPrices = DsBelnovexStock.custspprc
         LoadSPPrices(dtPrices, My.Settings.SPFile)
         CustspprcDataGridView.DataSource = dtPrices
     End Sub
@@ -298,7 +301,6 @@ Public Class frmCynovikToAttache
         If CustspprcBindingSource.Count > 0 Then
             For Each drv In CustspprcBindingSource
                 'FlagType = "P" then price is not a discount but actually a net price.
-                KFILine = ""
                 If drv.Item("FlagType") = "P" Then
                     KFILine = KFILine & Decimal.Round(drv.Item("MaxQtyBreak"), dp).ToString
                     KFILine = KFILine & ","

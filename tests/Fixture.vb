@@ -34,6 +34,9 @@ Friend Module Fixture
         Settings.DiscMatrixFile = Path.Combine(folder, "CynovikDiscMatrix.XML")
         WriteMatrix(Settings.DiscMatrixFile, codeThenPerc)
         Settings.SPKFIFile = Path.Combine(folder, "CynovikSupplierSP.KFI")
+        Settings.CynovikSupplierCode = "HYDRA"
+        Settings.UseLocations = True
+        Settings.StockDPs = 2
         Return folder
     End Function
 
@@ -86,11 +89,10 @@ Friend Module Fixture
         Return (Process.Start(start), home)
     End Function
 
-    ' Runs the export as a user does, and returns the KFI file's text.
-    Function Export() As String
-        File.Delete(Settings.SPKFIFile)
+    ' Runs the export as a user does. Returns the KFI file's lines and the folder of the log.
+    Function Export() As (Lines As String(), Home As String)
         Dim program = StartProgram("Export=True")
         Assert.True(program.Process.WaitForExit(60000), "the export did not end")
-        Return File.ReadAllText(Settings.SPKFIFile)
+        Return (File.ReadAllLines(Settings.SPKFIFile), program.Home)
     End Function
 End Module

@@ -65,7 +65,7 @@ Public Class SetupTests
             report.Show()
             Assert.Equal({"1|15", "2|25"}, GridRows(report.ReportViewer1.Controls.OfType(Of DataGridView)().Single()))
         End Using
-        Dim breaks = Export().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(line) line.Substring(line.IndexOf("<UP>")))
+        Dim breaks = Export().Lines.Select(Function(line) line.Substring(line.IndexOf("<UP>")))
         Assert.Equal({"<UP>100000000.00,9,17,,,", "<UP>100000000.00,9,7.5,,,"}, breaks)
     End Sub
 
