@@ -7,7 +7,7 @@ if [ -z "$DISPLAY" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24" bash "$0
 dotnet build "$here/ValviRa.Tests.vbproj" -v q -nologo -clp:ErrorsOnly
 out="$here/bin/Debug/net48"
 results=$(mktemp -d)
-export XDG_DATA_HOME="$results/data" XDG_CONFIG_HOME="$results/config" MONO_IOMAP=all
+export XDG_DATA_HOME="$results/data" XDG_CONFIG_HOME="$results/config" TMPDIR="$results" MONO_IOMAP=all
 cd "$out"
 set +e
 mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" ValviRa.Tests.dll -parallel none -noshadow -xml "$results/results.xml" "$@"
