@@ -13,7 +13,7 @@ set +e
 mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" ValviRa.Tests.dll -parallel none -noshadow -xml "$results/results.xml" "$@"
 rc=$?
 set -e
-passed=$(grep -o 'passed="[0-9]*"' "$results/results.xml" | head -1 | tr -dc 0-9)
-failed=$(grep -o 'failed="[0-9]*"' "$results/results.xml" | head -1 | tr -dc 0-9)
+passed=$(grep -o 'passed="[0-9]*"' "$results/results.xml" 2>/dev/null | head -1 | tr -dc 0-9)
+failed=$(grep -o 'failed="[0-9]*"' "$results/results.xml" 2>/dev/null | head -1 | tr -dc 0-9)
 echo "${passed:-0} passed, ${failed:-0} failed"
 exit $rc
