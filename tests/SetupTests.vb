@@ -7,6 +7,14 @@ Public Class SetupTests
             Select(Function(row) String.Join("|", row.Cells.Cast(Of DataGridViewCell)().Select(Function(cell) cell.Value))).ToArray()
     End Function
 
+    ' The rows that the report screen shows, read as the report opens them.
+    Private Shared Function ReportRows() As String()
+        Using report As New frmReports
+            report.Show()
+            Return GridRows(report.ReportViewer1.Controls.OfType(Of DataGridView)().Single())
+        End Using
+    End Function
+
     <Fact>
     Public Sub StartInSetupMode_LeavesSetupScreenOpenWithTheMatrixRows()
         PointSettingsAt({}, {}, 1, 15, 2, 25)
@@ -22,7 +30,6 @@ Public Class SetupTests
     <Fact>
     Public Sub SetUpTab_ChangesReachMySettings()
         PointSettingsAt({}, {})
-        Settings.UseLocations = True
         Using setup As New frmAmendDiscounts
             setup.Show()
             setup.TabControl1.SelectedTab = setup.TabPage1
@@ -38,11 +45,7 @@ Public Class SetupTests
     <Fact>
     Public Sub ReportScreen_ShowsTheMatrixRows()
         PointSettingsAt({}, {}, 1, 15, 2, 25)
-        Using report As New frmReports
-            report.Show()
-            Dim grid = report.ReportViewer1.Controls.OfType(Of DataGridView)().Single()
-            Assert.Equal({"1|15", "2|25"}, GridRows(grid))
-        End Using
+        Assert.Equal({"1|15", "2|25"}, ReportRows())
     End Sub
 
     <Fact>
@@ -61,10 +64,7 @@ Public Class SetupTests
             setup.BindingNavigatorDeleteItem.PerformClick()
             setup.DiscountMatrixBindingNavigatorSaveItem.PerformClick()
         End Using
-        Using report As New frmReports
-            report.Show()
-            Assert.Equal({"1|15", "2|25"}, GridRows(report.ReportViewer1.Controls.OfType(Of DataGridView)().Single()))
-        End Using
+        Assert.Equal({"1|15", "2|25"}, ReportRows())
         Dim breaks = Export().Lines.Select(Function(line) line.Substring(line.IndexOf("<UP>")))
         Assert.Equal({"<UP>100000000.00,9,17,,,", "<UP>100000000.00,9,7.5,,,"}, breaks)
     End Sub
