@@ -120,6 +120,7 @@ Public Class frmCynovikToAttache
             dtRow(i + 2) = Decimal.Round(dtRow(6) - ((dtRow(6) / 100 * dtRow(8)) + 0.001), 2)
             DsBelnovexStock.StkMasterPrice.AddStkMasterPriceRow(dtRow)
         Loop
+        reader.Close()
         StkMasterPriceDataGridView.Refresh()
     End Sub
 
@@ -170,10 +171,11 @@ Public Class frmCynovikToAttache
 
             myTable.Rows.Add(aRow)
         Loop
+        reader.Close()
     End Sub
     Private Function GetListPrice(StockCode As String) As Double
         Dim drv As DataRowView
-        dvStock.RowFilter = "StockCode = '" & StockCode & "'"
+        dvStock.RowFilter = "StockCode = '" & StockCode.Replace("'", "''") & "'"
         For Each drv In dvStock
             GetListPrice = drv.Item("ListPrice")
             Exit For
@@ -206,6 +208,7 @@ Public Class frmCynovikToAttache
             Next
             myTable.Rows.Add(aRow)
         Loop
+        reader.Close()
     End Sub
     Private Sub ExportStockSPAsKFI()
         'export the stock ranges in kfi format
@@ -222,7 +225,7 @@ Public Class frmCynovikToAttache
         specialCode = ""
         Try
             tsKFI = New StreamWriter(My.Settings.SPKFIFile)
-        Catch ex As IOException
+        Catch ex As Exception
             My.Application.Log.WriteEntry("Unable to write to SP KFI file " & My.Settings.SPKFIFile & vbCrLf & ex.ToString)
             Exit Sub
         End Try
@@ -293,7 +296,7 @@ Public Class frmCynovikToAttache
         dp = Convert.ToInt32(My.Settings.StockDPs)
         Dim specialCode As String
         'filter the view to only this stockcode
-        CustspprcBindingSource.Filter = "StockCode = '" & StockCode & "'"
+        CustspprcBindingSource.Filter = "StockCode = '" & StockCode.Replace("'", "''") & "'"
         ' Sorting by MaxQtyBreak sends the quantity breaks in ascending order.
         CustspprcBindingSource.Sort = "StockCode, MaxQtyBreak"
         ' False means the stock code has no special-price rows, and the caller then writes a
@@ -317,7 +320,9 @@ Public Class frmCynovikToAttache
                     KFILine = KFILine & ","
                     KFILine = KFILine & ","
                     KFILine = KFILine & "9"
+                    KFILine = KFILine & ","
                     KFILine = KFILine & drv.Item("NetPrice").ToString
+                    KFILine = KFILine & ","
                 End If
             Next
             Return True

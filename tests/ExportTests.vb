@@ -5,8 +5,8 @@ Public Class ExportTests
     <Fact>
     Public Sub Export_WritesEachStockCodeWithItsBreaksInOrder()
         PointSettingsAt({"B2|G|No special price|1|4|10.00|2", "A1|G|Two breaks|1|4|20.00|1", "C3|G|No matrix row|1|4|8.00|9"},
-                        {"D1|A1|50|12.5|D", "D1|A1|10|11.20|P"}, 1, 15, 2, 25)
-        Assert.Equal({"<Speed=100>HYDRA,,A1,<F9>A1" & Keys & "10,9,,11.2,50,9,,,912.5",
+                        {"D1|A1|10|11.20|P", "D1|A1|5|12.5|D"}, 1, 15, 2, 25)
+        Assert.Equal({"<Speed=100>HYDRA,,A1,<F9>A1" & Keys & "5,9,,,9,12.5,10,9,,11.2,",
                       "HYDRA,,B2,<F9>B2" & Keys & "100000000.00,9,7.5,,,",
                       "HYDRA,,C3,<F9>C3" & Keys & "100000000.00,9,8,,,"}, Export().Lines)
     End Sub
