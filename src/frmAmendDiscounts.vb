@@ -57,8 +57,7 @@ Public Class frmAmendDiscounts
 
             End If
 
-            .ShowDialog()
-            txtConfigPath.Text = .SelectedPath
+            If .ShowDialog() = DialogResult.OK Then txtConfigPath.Text = .SelectedPath
         End With
 
 
