@@ -3,7 +3,7 @@ Imports Microsoft.Reporting.WinForms
 Public Class SetupTests
 
     Private Shared Function GridRows(grid As DataGridView) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).
+        Return grid.Rows.Cast(Of DataGridViewRow)().
             Select(Function(row) String.Join("|", row.Cells.Cast(Of DataGridViewCell)().Select(Function(cell) cell.Value))).ToArray()
     End Function
 
