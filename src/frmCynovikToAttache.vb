@@ -3,7 +3,6 @@ Imports System.IO
 Public Class frmCynovikToAttache
     Dim dtPrices As New dsBelnovexStock.custspprcDataTable
     Dim dsHydra As New DataSet
-    Dim dtDiscMatrix As New DataTable
     Dim dvDiscMatrix As New DataView
     Dim dvStock As New DataView
     Dim tsKFI As StreamWriter
@@ -84,7 +83,6 @@ Public Class frmCynovikToAttache
         Dim strTemp As String
         Dim myArray() As Object
         Dim dtRow As DataRow
-        Dim fieldCount As Integer
         Dim i As Integer
         Try
             reader = New StreamReader(My.Settings.StockMasterFile)
@@ -126,7 +124,6 @@ Public Class frmCynovikToAttache
 
     Private Sub LoadSPPrices(ByVal myTable As DataTable, ByVal strFilename As String, Optional ByVal bHasHeader As Boolean = True, Optional ByVal strDelimiter As String = "|")
         Dim reader As StreamReader 'Declare a StreamReader object.
-        Dim fieldCount As Integer
         Dim strTemp As String
         Dim myArray As Object
         Dim aRow As DataRow
@@ -184,7 +181,6 @@ Public Class frmCynovikToAttache
 
     Private Sub LoadTableDataFromCSV(ByVal myTable As DataTable, ByVal strFilename As String, ByVal bHasHeader As Boolean, ByVal strDelimiter As String)
         Dim reader As StreamReader 'Declare a StreamReader object.
-        Dim fieldCount As Integer
         Dim myArray As Object
         Dim aRow As DataRow
         Dim i As Integer
@@ -289,12 +285,8 @@ Public Class frmCynovikToAttache
     Private Function ExportCustSP(StockCode As String) As Boolean
         'loop round to write out the stock price structure
         Dim drv As DataRowView
-        Dim IsNumber As Boolean
-        Dim Disc As Decimal
-        Dim dNetPrice As Decimal
         Dim dp As Integer
         dp = Convert.ToInt32(My.Settings.StockDPs)
-        Dim specialCode As String
         'filter the view to only this stockcode
         CustspprcBindingSource.Filter = "StockCode = '" & StockCode.Replace("'", "''") & "'"
         ' Sorting by MaxQtyBreak sends the quantity breaks in ascending order.
