@@ -101,7 +101,7 @@ Public Class frmCynovikToAttache
             ' Numeric columns go through Val, so a non-numeric field becomes 0, or its leading
             ' number, instead of raising an error.
             For i = 0 To UBound(myArray)
-                Select Case DsBelnovexStock.Tables("StkMasterPrice").Columns(i + 1).DataType.Name.ToString
+                Select Case DsBelnovexStock.Tables("StkMasterPrice").Columns(i + 1).DataType.Name
                     Case "Float", "Currency", "Double", "Decimal", "Int32", "Int16"
                         dtRow(i + 1) = Val(myArray(i).ToString)
                     Case Else
@@ -112,10 +112,9 @@ Public Class frmCynovikToAttache
             ' read, and it must be the discount code. Its percentage goes in the next column and
             ' the customer price in the one after.
             dtRow(i + 1) = GetDisc(dtRow(i))
-            ' Columns 6 and 8 are fixed as ListPrice and PercDisc. The 0.001 comes off before
-            ' rounding, so a result on exactly half a cent goes down. For example, list 20.00 at
-            ' 15% gives 20.00 - 3.001 = 16.999, which rounds to 17.00.
-            dtRow(i + 2) = Decimal.Round(dtRow(6) - ((dtRow(6) / 100 * dtRow(8)) + 0.001), 2)
+            ' The 0.001 comes off before rounding, so a result on exactly half a cent goes down. For
+            ' example, list 20.00 at 15% gives 20.00 - 3.001 = 16.999, which rounds to 17.00.
+            dtRow(i + 2) = Decimal.Round(dtRow("ListPrice") - ((dtRow("ListPrice") / 100 * dtRow("PercDisc")) + 0.001), 2)
             DsBelnovexStock.StkMasterPrice.AddStkMasterPriceRow(dtRow)
         Loop
         reader.Close()
@@ -157,7 +156,7 @@ Public Class frmCynovikToAttache
             ' This must be set before CustPrice below. A stock code that is not in the stock list
             ' gives a list price of 0.
             aRow("ListPrice") = GetListPrice(aRow("StockCode").ToString)
-            If aRow("FlagType").ToString = "P".ToString Then
+            If aRow("FlagType").ToString = "P" Then
                 aRow("CustPrice") = aRow("NetPrice")
             Else
                 ' Any flag other than P treats NetPrice as a percentage off list. For example,
