@@ -1,7 +1,7 @@
 Option Explicit On
 Imports System.IO
 Public Class frmCynovikToAttache
-    Dim dtPrices As New dsBelnovexStock.custspprcDataTable
+    Dim dtPrices As dsBelnovexStock.custspprcDataTable
     Dim dsHydra As New DataSet
     Dim dvDiscMatrix As New DataView
     Dim dvStock As New DataView
